@@ -137,6 +137,7 @@ DefaultValueAttribute("usuario@correo.example")> Public Property WinPopupTitulo(
             Return AutoVer
         End Get
         Set(ByVal value As Boolean)
+            AutoVer = value
             Me.Visible = value
         End Set
     End Property
