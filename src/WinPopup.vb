@@ -19,7 +19,7 @@ Partial Public Class WinPopup
 
     'visibilidad del cuadro
     Private ver As Boolean = True
-    Private AutoVer As Boolean = False
+    Private AutoVer As Boolean = True
 
 #End Region
 
@@ -74,7 +74,7 @@ Partial Public Class WinPopup
         End Set
     End Property
 
-    <Localizable(True), DefaultValueAttribute(30), Browsable(True), _
+    <Localizable(True), DefaultValueAttribute(25), Browsable(True), _
     Description("Velocidad con la cual aparece el mensaje, en milisegundos"), _
     Category("Appearance")> Public Property WinPopupGosthSpeed() As Integer
         Get
@@ -95,11 +95,7 @@ DefaultValueAttribute("usuario@correo.example")> Public Property WinPopupTitulo(
             Return Me.Titulo.Text
         End Get
         Set(ByVal value As String)
-            ' Backslashes are doubled before quotes are escaped, so the backslash added in
-            ' front of a quote is not doubled again. For example, a"b becomes a\"b. The getter
-            ' returns the escaped text, so assigning it back escapes it a second time. A
-            ' Nothing value throws.
-            Me.Titulo.Text = value.Replace("\", "\\").Replace("""", "\""")
+            Me.Titulo.Text = value
         End Set
     End Property
 
@@ -110,15 +106,14 @@ DefaultValueAttribute("usuario@correo.example")> Public Property WinPopupTitulo(
             Return Me.Fondo.Text
         End Get
         Set(ByVal value As String)
-            ' Same escaping and order as the title, so the same rules apply.
-            Me.Fondo.Text = value.Replace("\", "\\").Replace("""", "\""")
+            Me.Fondo.Text = value
         End Set
 
     End Property
 
     <Localizable(True), Browsable(True), Category("Appearance"), _
     Description("Determina si el cuadro de mensajes se oculta automáticamente"), _
-    DefaultValueAttribute(True)> Public Property WinPopupAutoHide() As Boolean
+    DefaultValueAttribute(False)> Public Property WinPopupAutoHide() As Boolean
         Get
             ' This reads False again after the hide timer has fired once, because the tick
             ' handler disables it.

@@ -32,12 +32,20 @@ Public Class PruebasWinPopup
         Assert.Equal(230, Popup.Width)
     End Sub
 
-    <Fact()> Public Sub TituloYMensaje_EscapanDiagonalesYComillas()
+    <Fact()> Public Sub TituloYMensaje_SeMuestranTalCual()
         Popup.WinPopupTitulo = "a""b\c"
         Popup.WinPopupMensaje = "a""b\c"
-        Assert.Equal("a\""b\\c", Popup.WinPopupTitulo)
-        Assert.Equal("a\""b\\c", Popup.WinPopupMensaje)
-        Assert.Throws(Of NullReferenceException)(Sub() Popup.WinPopupTitulo = Nothing)
+        Assert.Equal("a""b\c", Popup.WinPopupTitulo)
+        Assert.Equal("a""b\c", Popup.WinPopupMensaje)
+    End Sub
+
+    'el diseñador no escribe el valor que es igual al de por defecto, asi que debe ser el del control nuevo
+    <Fact()> Public Sub Nuevo_TieneLosValoresPorDefectoQueDeclara()
+        For Each propiedad As ComponentModel.PropertyDescriptor In ComponentModel.TypeDescriptor.GetProperties(Popup)
+            If propiedad.ComponentType Is GetType(WinPopup) AndAlso propiedad.Attributes(GetType(ComponentModel.DefaultValueAttribute)) IsNot Nothing Then
+                Assert.False(propiedad.ShouldSerializeValue(Popup), propiedad.Name)
+            End If
+        Next
     End Sub
 
     <Fact()> Public Sub Gosth_AgrandaDe22A100()
