@@ -79,7 +79,7 @@ Partial Public Class WinPopup
     Category("Appearance")> Public Property WinPopupGosthSpeed() As Integer
         Get
             'retorna el interval de la propiedad
-            Return CInt(Me.Timer.Interval)
+            Return Me.Timer.Interval
         End Get
         Set(ByVal value As Integer)
             'damos valor a la propiedad
